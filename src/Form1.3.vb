@@ -1,0 +1,786 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' End stops the application at once. Nothing here checks whether the form is pink with unsaved
+    ''' edits, so those are lost without a prompt.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        End
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Saves every entry field to data.ini under PathName. Each value goes through PwdEnc and is
+    ''' written as its own key. Empty boxes are written too, since nothing here skips them. The
+    ''' result of each write is discarded by Call, so the form turns light grey whatever the writes
+    ''' returned.
+    ''' </summary>
+    Private Sub btnTouroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTouroku.Click
+        ' The values are read into locals first, then all writes follow. Their order does not
+        ' matter because each key is independent.
+        Dim mise01 As String = txtMise01.Text
+        Dim kouza01 As String = txtKouza01.Text
+        Dim ansyou01 As String = txtAnsyou01.Text
+        Dim ansyou02 As String = txtAnsyou02.Text
+        Dim ansyou03 As String = txtAnsyou03.Text
+        Dim ansyou04 As String = txtAnsyou04.Text
+        Dim PowerDirectPW As String = txtPowerDirectPW.Text
+        ' strdata_A to strdata_AX follow the grid boxes in order: txtA0 to txtA4, then B0 to B4,
+        ' through J0 to J4, 50 values in all. The letters are only a running sequence. The row and
+        ' column live in the box name.
+        Dim strdata_A As String = txtA0.Text
+        Dim strdata_B As String = txtA1.Text
+        Dim strdata_C As String = txtA2.Text
+        Dim strdata_D As String = txtA3.Text
+        Dim strdata_E As String = txtA4.Text
+        Dim strdata_F As String = txtB0.Text
+        Dim strdata_G As String = txtB1.Text
+        Dim strdata_H As String = txtB2.Text
+        Dim strdata_I As String = txtB3.Text
+        Dim strdata_J As String = txtB4.Text
+        Dim strdata_K As String = txtC0.Text
+        Dim strdata_L As String = txtC1.Text
+        Dim strdata_M As String = txtC2.Text
+        Dim strdata_N As String = txtC3.Text
+        Dim strdata_O As String = txtC4.Text
+        Dim strdata_P As String = txtD0.Text
+        Dim strdata_Q As String = txtD1.Text
+        Dim strdata_R As String = txtD2.Text
+        Dim strdata_S As String = txtD3.Text
+        Dim strdata_T As String = txtD4.Text
+        Dim strdata_U As String = txtE0.Text
+        Dim strdata_V As String = txtE1.Text
+        Dim strdata_W As String = txtE2.Text
+        Dim strdata_X As String = txtE3.Text
+        Dim strdata_Y As String = txtE4.Text
+        Dim strdata_Z As String = txtF0.Text
+
+        Dim strdata_AA As String = txtF1.Text
+        Dim strdata_AB As String = txtF2.Text
+        Dim strdata_AC As String = txtF3.Text
+        Dim strdata_AD As String = txtF4.Text
+        Dim strdata_AE As String = txtG0.Text
+        Dim strdata_AF As String = txtG1.Text
+        Dim strdata_AG As String = txtG2.Text
+        Dim strdata_AH As String = txtG3.Text
+        Dim strdata_AI As String = txtG4.Text
+        Dim strdata_AJ As String = txtH0.Text
+        Dim strdata_AK As String = txtH1.Text
+        Dim strdata_AL As String = txtH2.Text
+        Dim strdata_AM As String = txtH3.Text
+        Dim strdata_AN As String = txtH4.Text
+        Dim strdata_AO As String = txtI0.Text
+
+        Dim strdata_AP As String = txtI1.Text
+        Dim strdata_AQ As String = txtI2.Text
+        Dim strdata_AR As String = txtI3.Text
+        Dim strdata_AS As String = txtI4.Text
+        Dim strdata_AT As String = txtJ0.Text
+        Dim strdata_AU As String = txtJ1.Text
+        Dim strdata_AV As String = txtJ2.Text
+        Dim strdata_AW As String = txtJ3.Text
+        Dim strdata_AX As String = txtJ4.Text
+
+        IniFileName = PathName & "\data.ini"
+        ' Section "datalist" holds the branch (M1), account (K1), the four PIN digits (A1 to A4)
+        ' and the web password (P1).
+        Call IniFileHandler.WritePrivateProfileString("datalist", "M1", PwdEnc(mise01), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist", "K1", PwdEnc(kouza01), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        ' Keys A1 to A4 are also used in "datalist2" for grid cells. The two sections keep them
+        ' apart, so these writes must keep the section name "datalist".
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A1", PwdEnc(ansyou01), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A2", PwdEnc(ansyou02), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A3", PwdEnc(ansyou03), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A4", PwdEnc(ansyou04), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist", "P1", PwdEnc(PowerDirectPW), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        ' Section "datalist2" holds the grid. Each key is its box name without the "txt" prefix,
+        ' for example txtC3 is stored as C3, and the value read back for a key must go to the same
+        ' box.
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A0", PwdEnc(strdata_A), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A1", PwdEnc(strdata_B), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A2", PwdEnc(strdata_C), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A3", PwdEnc(strdata_D), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A4", PwdEnc(strdata_E), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B0", PwdEnc(strdata_F), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B1", PwdEnc(strdata_G), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B2", PwdEnc(strdata_H), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B3", PwdEnc(strdata_I), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B4", PwdEnc(strdata_J), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C0", PwdEnc(strdata_K), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C1", PwdEnc(strdata_L), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C2", PwdEnc(strdata_M), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C3", PwdEnc(strdata_N), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C4", PwdEnc(strdata_O), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D0", PwdEnc(strdata_P), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D1", PwdEnc(strdata_Q), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D2", PwdEnc(strdata_R), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D3", PwdEnc(strdata_S), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D4", PwdEnc(strdata_T), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E0", PwdEnc(strdata_U), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E1", PwdEnc(strdata_V), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E2", PwdEnc(strdata_W), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E3", PwdEnc(strdata_X), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E4", PwdEnc(strdata_Y), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F0", PwdEnc(strdata_Z), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        ' strdata_AA continues the sequence after strdata_Z, so this is txtF1 and key F1.
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F1", PwdEnc(strdata_AA), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F2", PwdEnc(strdata_AB), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F3", PwdEnc(strdata_AC), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F4", PwdEnc(strdata_AD), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G0", PwdEnc(strdata_AE), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G1", PwdEnc(strdata_AF), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G2", PwdEnc(strdata_AG), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G3", PwdEnc(strdata_AH), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G4", PwdEnc(strdata_AI), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H0", PwdEnc(strdata_AJ), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H1", PwdEnc(strdata_AK), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H2", PwdEnc(strdata_AL), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H3", PwdEnc(strdata_AM), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H4", PwdEnc(strdata_AN), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I0", PwdEnc(strdata_AO), IniFileName)
+
+        IniFileName = PathName & "\data.ini"
+        ' strdata_AP is txtI1, continuing after I0 in the same row-then-column pattern.
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I1", PwdEnc(strdata_AP), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I2", PwdEnc(strdata_AQ), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I3", PwdEnc(strdata_AR), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I4", PwdEnc(strdata_AS), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J0", PwdEnc(strdata_AT), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J1", PwdEnc(strdata_AU), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J2", PwdEnc(strdata_AV), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J3", PwdEnc(strdata_AW), IniFileName)
+        IniFileName = PathName & "\data.ini"
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J4", PwdEnc(strdata_AX), IniFileName)
+
+        ' Light grey marks that the saved file now matches the boxes. The next edit after this
+        ' turns the form pink again.
+        BackColor = Color.LightGray
+    End Sub
+
+    ''' <summary>
+    ''' One of four one-character PIN boxes chained in sequence. Each accepts a digit and passes
+    ''' focus to the next.
+    ''' </summary>
+    Private Sub txtAnsyou01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAnsyou01.TextChanged
+
+        ' While blnFormFirstTime is True, text changes leave the colour alone. Once it is False,
+        ' any edit turns the form pink. btnTouroku resets it to light grey, so pink marks edits
+        ' made since the last save.
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        ' Text that did not come through the KeyPress filter, such as a context-menu paste, is
+        ' checked only here. IsNumeric accepts more than plain digits, for example a leading sign
+        ' or a decimal point, so such text is kept.
+        If (Not IsNumeric(txtAnsyou01.Text)) Then
+            ' Setting Text here raises TextChanged again and re-enters this handler with an empty
+            ' box. IsNumeric("") is False, so that second pass sets Nothing again. The text no
+            ' longer changes, so no third event follows.
+            txtAnsyou01.Text = Nothing
+
+        End If
+
+        ' This runs on every text change, not only when a digit is added. A backspace that empties
+        ' this box, or the clear above, also sends focus on to txtAnsyou02.
+        txtAnsyou02.Select()
+
+    End Sub
+    Private Sub txtAnsyou02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAnsyou02.TextChanged
+
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        If (Not IsNumeric(txtAnsyou02.Text)) Then
+            txtAnsyou02.Text = Nothing
+
+        End If
+
+        ' Focus moves on after any change, including one that empties the box, so backspacing here
+        ' still jumps forward to txtAnsyou03.
+        txtAnsyou03.Select()
+
+    End Sub
+
+    Private Sub txtAnsyou03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAnsyou03.TextChanged
+
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        If (Not IsNumeric(txtAnsyou03.Text)) Then
+            txtAnsyou03.Text = Nothing
+
+        End If
+
+        ' As above, any change, even clearing the box, moves focus on to txtAnsyou04.
+        txtAnsyou04.Select()
+
+    End Sub
+
+    Private Sub txtAnsyou04_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAnsyou04.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        If (Not IsNumeric(txtAnsyou04.Text)) Then
+            txtAnsyou04.Text = Nothing
+
+        End If
+
+        ' The last PIN box hands focus to txtPowerDirectPW on any change, including one that
+        ' empties it.
+        txtPowerDirectPW.Select()
+    End Sub
+
+    Private Sub TextAnsyou01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnsyou01.KeyPress
+        ' The colour is set before the key is checked, so even a rejected key turns the form pink.
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        Dim strKeyPress As Char
+
+        strKeyPress = e.KeyChar
+        ' Only digits and backspace get through. The dash and dot branches reject exactly as the
+        ' final Else would.
+        If strKeyPress = "-"c Then
+            ' Ignore dash.
+            e.Handled = True
+        ElseIf strKeyPress = "."c Then
+            ' Ignore dot.
+            e.Handled = True
+        ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
+            ' Handle digits 0 through 9.
+            Return
+        ElseIf AscW(strKeyPress) = 8 Then
+            ' Handle backspaces.
+            Return
+        Else
+            ' Don't allow other characters.
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The branch box clears non-numeric text and moves on to the account box once it holds 3
+    ''' characters.
+    ''' </summary>
+    Private Sub txtMise01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMise01.TextChanged
+
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        ' Same rule as the PIN boxes. Non-numeric text is dropped, and the cleared box re-enters
+        ' this handler once with empty text.
+        If (Not IsNumeric(txtMise01.Text)) Then
+            txtMise01.Text = Nothing
+
+        End If
+        Dim PHS1 As Integer = txtMise01.Text.Length
+        Dim strPhsF As String
+        strPhsF = PHS1.ToString
+        ' strPhsF is a String compared with the number 3, so VB converts it to a number before
+        ' comparing. Focus moves on to txtKouza01 only when the length is exactly 3. Typing a
+        ' fourth character, or deleting back to 2, leaves focus where it is.
+        If strPhsF = 3 Then
+
+            txtKouza01.Select()
+        Else
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same key filter as txtAnsyou01: digits and backspace only, and any key press marks the form
+    ''' pink.
+    ''' </summary>
+    Private Sub TextMise01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMise01.KeyPress
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        Dim strKeyPress As Char
+
+        strKeyPress = e.KeyChar
+        If strKeyPress = "-"c Then
+            ' Ignore dash.
+            e.Handled = True
+        ElseIf strKeyPress = "."c Then
+            ' Ignore dot.
+            e.Handled = True
+        ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
+            ' Handle digits 0 through 9.
+            Return
+        ElseIf AscW(strKeyPress) = 8 Then
+            ' Handle backspaces.
+            Return
+        Else
+            ' Don't allow other characters.
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The account box clears non-numeric text and moves on to the first PIN box once it holds 7
+    ''' characters.
+    ''' </summary>
+    Private Sub txtKouza01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtKouza01.TextChanged
+
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        ' Non-numeric text empties the box, which re-runs this handler once with empty text before
+        ' the length check below.
+        If (Not IsNumeric(txtKouza01.Text)) Then
+            txtKouza01.Text = Nothing
+
+        End If
+        Dim PHS1 As Integer = txtKouza01.Text.Length
+        Dim strPhsF As String
+        strPhsF = PHS1.ToString
+        ' Same string-to-number comparison as in txtMise01. Focus jumps to the first PIN box only
+        ' when the account box holds exactly 7 characters.
+        If strPhsF = 7 Then
+            txtAnsyou01.Select()
+        Else
+
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same key filter again. The 7-character jump in txtKouza01_TextChanged relies on only digits
+    ''' reaching the box.
+    ''' </summary>
+    Private Sub TextKouza01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKouza01.KeyPress
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        Dim strKeyPress As Char
+
+        strKeyPress = e.KeyChar
+        If strKeyPress = "-"c Then
+            ' Ignore dash.
+            e.Handled = True
+        ElseIf strKeyPress = "."c Then
+            ' Ignore dot.
+            e.Handled = True
+        ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
+            ' Handle digits 0 through 9.
+            Return
+        ElseIf AscW(strKeyPress) = 8 Then
+            ' Handle backspaces.
+            Return
+        Else
+            ' Don't allow other characters.
+            e.Handled = True
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Grid cell handler. Every txt[A-J][0-4] box follows the same pattern: mark the form edited,
+    ''' upper-case the text, then move focus to the same column one row down.
+    ''' </summary>
+    Private Sub txtA0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        ' Assigning Text raises TextChanged again whenever the case actually changes. The second
+        ' pass finds the text already upper case, assigns the same value and stops. There is no
+        ' character filter here, so anything typed is kept and upper-cased.
+        txtA0.Text = UCase(txtA0.Text)
+        ' Grid entry runs down a column, A0 to B0 to C0 and so on, not across a row. The box names
+        ' decide the order, and focus moves after any change, including clearing the box.
+        txtB0.Select()
+    End Sub
+
+    Private Sub txtA1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtA1.Text = UCase(txtA1.Text)
+        ' Column 1 runs A1 to B1 and so on, in the same top-to-bottom order as column 0.
+        txtB1.Select()
+    End Sub
+
+    Private Sub txtA2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtA2.Text = UCase(txtA2.Text)
+        ' Column 2 runs top to bottom.
+        txtB2.Select()
+    End Sub
+
+    Private Sub txtA3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtA3.Text = UCase(txtA3.Text)
+        ' Column 3 runs top to bottom.
+        txtB3.Select()
+    End Sub
+
+    Private Sub txtA4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtA4.Text = UCase(txtA4.Text)
+        ' Column 4 runs top to bottom.
+        txtB4.Select()
+    End Sub
+
+    Private Sub txtB0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtB0.Text = UCase(txtB0.Text)
+        ' Next box in column 0.
+        txtC0.Select()
+    End Sub
+
+    Private Sub txtB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtB1.Text = UCase(txtB1.Text)
+        txtC1.Select()
+    End Sub
+
+    Private Sub txtB2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtB2.Text = UCase(txtB2.Text)
+        txtC2.Select()
+    End Sub
+
+    Private Sub txtB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtB3.Text = UCase(txtB3.Text)
+        txtC3.Select()
+    End Sub
+
+    Private Sub txtB4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtB4.Text = UCase(txtB4.Text)
+        txtC4.Select()
+    End Sub
+
+    Private Sub txtC0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtC0.Text = UCase(txtC0.Text)
+        ' Column 0 continues to row D.
+        txtD0.Select()
+    End Sub
+
+    Private Sub txtC1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtC1.Text = UCase(txtC1.Text)
+        txtD1.Select()
+    End Sub
+
+    Private Sub txtC2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtC2.Text = UCase(txtC2.Text)
+        txtD2.Select()
+    End Sub
+
+    Private Sub txtC3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtC3.Text = UCase(txtC3.Text)
+        txtD3.Select()
+    End Sub
+
+    Private Sub txtC4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtC4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtC4.Text = UCase(txtC4.Text)
+        txtD4.Select()
+    End Sub
+
+    Private Sub txtD0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtD0.Text = UCase(txtD0.Text)
+        ' Column 0 continues to row E.
+        txtE0.Select()
+    End Sub
+
+    Private Sub txtD1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtD1.Text = UCase(txtD1.Text)
+        txtE1.Select()
+    End Sub
+
+    Private Sub txtD2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtD2.Text = UCase(txtD2.Text)
+        txtE2.Select()
+    End Sub
+
+    Private Sub txtD3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtD3.Text = UCase(txtD3.Text)
+        txtE3.Select()
+    End Sub
+
+    Private Sub txtD4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtD4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtD4.Text = UCase(txtD4.Text)
+        txtE4.Select()
+    End Sub
+
+    Private Sub txtE0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtE0.Text = UCase(txtE0.Text)
+        ' Column 0 continues to row F.
+        txtF0.Select()
+    End Sub
+
+    Private Sub txtE1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtE1.Text = UCase(txtE1.Text)
+        txtF1.Select()
+    End Sub
+
+    Private Sub txtE2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtE2.Text = UCase(txtE2.Text)
+        txtF2.Select()
+    End Sub
+
+    Private Sub txtE3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtE3.Text = UCase(txtE3.Text)
+        txtF3.Select()
+    End Sub
+
+    Private Sub txtE4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtE4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtE4.Text = UCase(txtE4.Text)
+        txtF4.Select()
+    End Sub
+
+    Private Sub txtF0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtF0.Text = UCase(txtF0.Text)
+        ' Column 0 continues to row G.
+        txtG0.Select()
+    End Sub
+
+    Private Sub txtF1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtF1.Text = UCase(txtF1.Text)
+        txtG1.Select()
+    End Sub
+
+    Private Sub txtF2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtF2.Text = UCase(txtF2.Text)
+        txtG2.Select()
+    End Sub
+
+    Private Sub txtF3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtF3.Text = UCase(txtF3.Text)
+        txtG3.Select()
+    End Sub
+
+    Private Sub txtF4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtF4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtF4.Text = UCase(txtF4.Text)
+        txtG4.Select()
+    End Sub
+
+    Private Sub txtG0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtG0.Text = UCase(txtG0.Text)
+        ' Column 0 continues to row H.
+        txtH0.Select()
+    End Sub
+
+    Private Sub txtG1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG1.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtG1.Text = UCase(txtG1.Text)
+        txtH1.Select()
+    End Sub
+
+    Private Sub txtG2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG2.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtG2.Text = UCase(txtG2.Text)
+        txtH2.Select()
+    End Sub
+
+    Private Sub txtG3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG3.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtG3.Text = UCase(txtG3.Text)
+        txtH3.Select()
+    End Sub
+
+    Private Sub txtG4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG4.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtG4.Text = UCase(txtG4.Text)
+        txtH4.Select()
+    End Sub
+
+    Private Sub txtH0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtH0.TextChanged
+        If blnFormFirstTime = False Then
+            BackColor = Color.Pink
+        Else
+        End If
+        txtH0.Text = UCase(txtH0.Text)
+        ' Column 0 continues to row I.
+        txtI0.Select()
+    End Sub
+End Class

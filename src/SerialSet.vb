@@ -1,0 +1,81 @@
+Public Class SerialSet
+
+
+    Public PathName As String = GetAppPath()
+
+    Public Class IniFileHandler
+
+        Declare Function GetPrivateProfileString Lib "KERNEL32.DLL" Alias "GetPrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+        Declare Function GetPrivateProfileInt Lib "KERNEL32.DLL" Alias "GetPrivateProfileIntA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal nDefault As Integer, ByVal lpFileName As String) As Integer
+        Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+        Declare Function WritePrivateProfileInt Lib "KERNEL32.DLL" Alias "WritePrivateProfileIntA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpInt As Integer, ByVal lpFileName As String) As Integer
+
+    End Class
+    Public Shared Function GetAppPath() As String
+
+        Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
+    End Function
+
+
+    Dim IniFileName As String
+    Dim IniGet As Integer
+    Dim IniGetString As String
+
+    Private Sub btnSNtouroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSNtouroku.Click
+
+
+    End Sub
+
+    Private Sub txtSerialSet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSerialSet.KeyPress
+        '半角数字と、バックスペース以外の時は、イベントをキャンセルする
+        If ((e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> vbBack) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+
+    End Sub
+
+    'パスワードの暗号化
+    Private Function PwdEnc(ByVal Str As String) As String
+        Dim Enc_Str As String = ""
+        Dim tmp As String = ""
+        Dim strLen As Integer
+        Dim Result_Str As String
+
+        Enc_Str = ""
+        Result_Str = ""
+        Do Until Str.Length <= 0
+            tmp = Format(Asc(Str.Substring(0, 1)), "000")
+            Result_Str = Result_Str & tmp
+            Str = Str.Substring(1)
+        Loop
+        Enc_Str = Result_Str
+        Return Enc_Str
+    End Function
+
+    'パスワードの復号化
+    Private Function PwdDec(ByVal Str As String) As String
+        Dim Dec_Str As String = ""
+        Dim tmp As String = ""
+        Dim Result_Str As String
+        Dim strLen As Integer
+
+        Dec_Str = ""
+        Result_Str = ""
+        Do Until Str.Length <= 0
+            tmp = Str.Substring(0, 3)
+            Result_Str = Result_Str & Chr(CInt(tmp))
+            Str = Str.Substring(3)
+        Loop
+        Dec_Str = Result_Str
+        Return Dec_Str
+    End Function
+
+    Private Sub SerialSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+
+    End Sub
+End Class
