@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' dialog runs before any other value is loaded, so the dialog closes before the remaining
     ''' fields are filled. Every value passes through PwdDec before it reaches a control.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Shared read buffer, reused for every key below. It is filled once with 255 spaces, so
         ' Len(AA1) stays 255 on every call.
         Dim AA1 As String

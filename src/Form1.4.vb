@@ -6,6 +6,10 @@ Partial Public Class Form1
     ''' below turns the form pink, and nothing here turns it back.
     ''' </summary>
     Private blnFormFirstTime As Boolean
+    ' 照合欄 1〜3 が最後に色を付けたカードの番地 (例 "B3")。
+    Private strMemSec01 As String
+    Private strMemSec02 As String
+    Private strMemSec03 As String
 
     Friend WithEvents txtJ1 As System.Windows.Forms.TextBox
     Friend WithEvents txtI1 As System.Windows.Forms.TextBox

@@ -11,7 +11,7 @@ Partial Public Class Form1
     Dim IniFileName As String
     Dim IniGet As Integer
     Dim IniGetString As String
-    Public PathName As String
+    Public PathName As String = startPW.GetAppPath()
 
     Friend WithEvents txtMise01 As System.Windows.Forms.TextBox
     Friend WithEvents txtPowerDirectPW As System.Windows.Forms.TextBox
@@ -200,8 +200,8 @@ Partial Public Class Form1
             ViewPW.ShowDialog()
         End If
     End Sub
-    Private Sub シリアル登録SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Private Sub シリアル登録SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles シリアル登録SToolStripMenuItem.Click
+        SerialSet.ShowDialog()
 
     End Sub
 
@@ -225,7 +225,7 @@ Partial Public Class Form1
     End Function
 
     ' 復号化
-    Private Function PwdDec(ByVal Str As String) As String
+    Friend Function PwdDec(ByVal Str As String) As String
         Dim tempchar As String                               ' 文字作成用
         Dim DecStr As String                                ' 復号文字
 

@@ -22,7 +22,9 @@ Public Class SerialSet
     Dim IniGetString As String
 
     Private Sub btnSNtouroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSNtouroku.Click
-
+        IniFileName = PathName & "\data.ini"
+        IniFileHandler.WritePrivateProfileString("datalist", "S1", PwdEnc(txtSerialSet.Text), IniFileName)
+        Me.Close()
 
     End Sub
 
