@@ -16,7 +16,6 @@ Public Class ViewPW
             '暗証番号の下二桁を表示
             Form1.txtAnsyou03.PasswordChar = vbNullChar
             Form1.txtAnsyou04.PasswordChar = vbNullChar
-            txtViewPW.Text = ""
             Me.Close()
 
         Else
