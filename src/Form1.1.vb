@@ -18,14 +18,16 @@ Partial Public Class Form1
         txtSec01.SelectionStart = 2
 
         If txtSec01.Text.Length <> 2 Then
-            lblSecSet01.Text = ""
             cell = Me.Controls("txt" & strMemSec01)
             If cell IsNot Nothing Then
                 lblSecSet01.Text = cell.Text
                 cell.BackColor = Color.White
                 strMemSec01 = ""
             End If
+            lblSecSet01.Text = ""
         Else
+            cell = Me.Controls("txt" & strMemSec01)
+            If cell IsNot Nothing Then cell.BackColor = Color.White
             strMemSec01 = txtSec01.Text
             cell = Me.Controls("txt" & strMemSec01)
             If cell IsNot Nothing Then

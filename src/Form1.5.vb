@@ -5,9 +5,8 @@ Partial Public Class Form1
     Private Sub txtSec02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSec02.TextChanged
 
         ' Handler for the second seat code box. It highlights the seat box whose name matches a
-        ' full two-character code, and clears the last one once the code is no longer two
-        ' characters long. Rows run A to J and seats 0 to 4, giving 10 × 5 = 50 codes from A0 to
-        ' J4.
+        ' full two-character code, and clears the last one once the code no longer matches it.
+        ' Rows run A to J and seats 0 to 4, giving 10 × 5 = 50 codes from A0 to J4.
         If txtSec02.Text = "l" Then
             ' Rows run A to J, so L is not a row letter. A lone l or L becomes I. Assigning Text
             ' here raises TextChanged again, so this handler first runs nested with "I" and then
@@ -36,11 +35,10 @@ Partial Public Class Form1
         pstrCur = txtSec02.Text
 
         ' Any length other than 2 counts as a broken code: an empty box, one character, or three
-        ' or more characters. All of these release the seat remembered from the last full code.
-        If intLen <> 2 Then
+        ' or more characters. All of these, and a full code other than the remembered one, release
+        ' the seat remembered from the last full code.
+        If intLen <> 2 Or strMemSec02 <> pstrCur Then
 
-            ' The label is blanked first, so a stored code that matches no case leaves it empty.
-            lblSecSet02.Text = ""
             ' strMemSec02 holds the code of the seat currently shown in gold. Each case turns that
             ' box back to white and empties the memory. The next short-length edit then matches
             ' Case Else and does nothing further.
@@ -296,11 +294,12 @@ Partial Public Class Form1
                     lblSecSet02.Text = txtJ4.Text
                     txtJ4.BackColor = Color.White
                     strMemSec02 = ""
-                ' Reached when nothing is remembered or the stored code is not a seat. The label
-                ' keeps the blank set just above.
+                ' Reached when nothing is remembered or the stored code is not a seat.
                 Case Else
 
             End Select
+            ' The label is blanked after the release, so it shows no value for a released seat.
+            lblSecSet02.Text = ""
 
         End If
 
@@ -308,7 +307,7 @@ Partial Public Class Form1
         ' while "B3" gold-highlights txtB3.
         If intLen = 2 Then
             ' The code is remembered before the lookup and even when it names no seat. The next
-            ' edit that changes the length will then look it up in the reset block above.
+            ' edit that changes it will then look it up in the reset block above.
             strMemSec02 = txtSec02.Text
 
             ' pstrCur holds the same text as txtSec02.Text, captured after the case fixes above.

@@ -39,13 +39,11 @@ Partial Public Class Form1
         seca = txtSec03.Text
 
         ' Any length other than two counts as "no code": empty, one character, or three or more.
-        ' Only the cell recorded in strMemSec03 is set back to white, so just one highlight is
-        ' reset, not the whole grid.
-        If Not (strLen = 2) Then
-            lblSecSet03.Text = ""
-            ' The label is cleared first, and the matching branch then writes the remembered
-            ' cell's value back into it. With no match it stays empty. Each branch clears
-            ' strMemSec03 so a later edit does not reset the same cell again.
+        ' That, or a full code other than the remembered one, resets the cell recorded in
+        ' strMemSec03 to white, so just one highlight is reset, not the whole grid.
+        If Not (strLen = 2) Or strMemSec03 <> seca Then
+            ' The label is cleared after the Select, so it shows no value for a reset cell. Each
+            ' branch clears strMemSec03 so a later edit does not reset the same cell again.
             Select Case strMemSec03
                 ' These labels and the ones in the second Select cover the same 50 cells, columns
                 ' A to J and rows 0 to 4. A cell added to one must be added to the other, or its
@@ -254,12 +252,12 @@ Partial Public Class Form1
                 ' "K5" or "A9". Nothing is repainted.
                 Case Else
             End Select
+            lblSecSet03.Text = ""
         End If
 
         ' Exactly two characters means a full code. It is stored before the lookup, even when it
-        ' names no cell, so the next edit that changes the length knows which cell to reset. Only
-        ' an edit to any other length clears the pink. Replacing B3 with B4 in one step, for
-        ' example by typing over a selection, overwrites the stored code and leaves B3 pink.
+        ' names no cell, so the next edit that changes it knows which cell to reset. Replacing B3
+        ' with B4 in one step, for example by typing over a selection, clears B3's pink above.
         If strLen = 2 Then
             strMemSec03 = txtSec03.Text
             Select Case seca
@@ -415,8 +413,8 @@ Partial Public Class Form1
                 Case "J4"
                     lblSecSet03.Text = txtJ4.Text
                     txtJ4.BackColor = Color.Pink
-                ' A two-character code that names no cell, such as "Z1", leaves the label and
-                ' every colour as they were.
+                ' A two-character code that names no cell, such as "Z1", leaves the label blank
+                ' and no cell pink.
                 Case Else
             End Select
         End If

@@ -31,13 +31,15 @@ Public Class CardLookupTests
     End Sub
 
     <Fact>
-    Public Sub AnotherLengthPutsTheCellBackToWhite()
+    Public Sub AnotherLengthOrCodePutsTheCellBackToWhite()
         Dim f = StartWithCard()
         For Each box In {f.txtSec01, f.txtSec02, f.txtSec03}
             box.Text = "b3"
             Assert.NotEqual(Color.White, f.txtB3.BackColor)
-            box.Text = "b"
+            box.Text = "a0"
             Assert.Equal(Color.White, f.txtB3.BackColor)
+            box.Text = "a"
+            Assert.Equal(Color.White, f.txtA0.BackColor)
         Next
         f.txtSec01.Text = "b3"
         f.txtSec01.Text = "b"
