@@ -17,17 +17,15 @@ Partial Public Class Form1
         txtSec01.Text = UCase(txtSec01.Text)
         txtSec01.SelectionStart = 2
 
-        If txtSec01.Text.Length <> 2 Then
+        If txtSec01.Text.Length <> 2 Or strMemSec01 <> txtSec01.Text Then
             cell = Me.Controls("txt" & strMemSec01)
             If cell IsNot Nothing Then
-                lblSecSet01.Text = cell.Text
                 cell.BackColor = Color.White
                 strMemSec01 = ""
             End If
             lblSecSet01.Text = ""
-        Else
-            cell = Me.Controls("txt" & strMemSec01)
-            If cell IsNot Nothing Then cell.BackColor = Color.White
+        End If
+        If txtSec01.Text.Length = 2 Then
             strMemSec01 = txtSec01.Text
             cell = Me.Controls("txt" & strMemSec01)
             If cell IsNot Nothing Then
