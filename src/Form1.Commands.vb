@@ -1,5 +1,3 @@
-Imports shinseiLogin.shinsei_scraping
-Imports shinseiLogin.rStringClass
 Imports System.Security
 
 Partial Public Class Form1
