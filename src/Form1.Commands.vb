@@ -180,7 +180,7 @@ Partial Public Class Form1
         PassSetting.ShowDialog()
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPwdView.Click
+    Private Sub btnPwdView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPwdView.Click
         'ini指定
         Dim Buffer As String = Space(255)                         ' バッファ作成
         Dim tempStr As String                                     ' 複合化した値をいれる
@@ -246,7 +246,7 @@ Partial Public Class Form1
 #End Region
 
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert03.Click
+    Private Sub btnInsert03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert03.Click
         Clipboard.SetDataObject(Me.txtPowerDirectPW.Text)
 
     End Sub

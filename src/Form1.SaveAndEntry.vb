@@ -295,7 +295,7 @@ Partial Public Class Form1
         txtPowerDirectPW.Select()
     End Sub
 
-    Private Sub TextAnsyou01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnsyou01.KeyPress
+    Private Sub txtAnsyou01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAnsyou01.KeyPress
         ' The colour is set before the key is checked, so even a rejected key turns the form pink.
         If blnFormFirstTime = False Then
             BackColor = Color.Pink
@@ -356,7 +356,7 @@ Partial Public Class Form1
     ''' Same key filter as txtAnsyou01: digits and backspace only, and any key press marks the form
     ''' pink.
     ''' </summary>
-    Private Sub TextMise01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMise01.KeyPress
+    Private Sub txtMise01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMise01.KeyPress
         If blnFormFirstTime = False Then
             BackColor = Color.Pink
         Else
@@ -413,7 +413,7 @@ Partial Public Class Form1
     ''' Same key filter again. The 7-character jump in txtKouza01_TextChanged relies on only digits
     ''' reaching the box.
     ''' </summary>
-    Private Sub TextKouza01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKouza01.KeyPress
+    Private Sub txtKouza01_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtKouza01.KeyPress
         If blnFormFirstTime = False Then
             BackColor = Color.Pink
         Else

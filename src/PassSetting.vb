@@ -39,7 +39,7 @@ Public Class PassSetting
         End Select
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClsPassSetting.Click
+    Private Sub btnClsPassSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClsPassSetting.Click
         Me.Close()
     End Sub
 
