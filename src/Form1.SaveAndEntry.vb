@@ -18,200 +18,133 @@ Partial Public Class Form1
     ''' returned.
     ''' </summary>
     Private Sub btnTouroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTouroku.Click
-        ' The values are read into locals first, then all writes follow. Their order does not
-        ' matter because each key is independent.
-        Dim mise01 As String = txtMise01.Text
-        Dim kouza01 As String = txtKouza01.Text
-        Dim ansyou01 As String = txtAnsyou01.Text
-        Dim ansyou02 As String = txtAnsyou02.Text
-        Dim ansyou03 As String = txtAnsyou03.Text
-        Dim ansyou04 As String = txtAnsyou04.Text
-        Dim PowerDirectPW As String = txtPowerDirectPW.Text
-        ' strdata_A to strdata_AX follow the grid boxes in order: txtA0 to txtA4, then B0 to B4,
-        ' through J0 to J4, 50 values in all. The letters are only a running sequence. The row and
-        ' column live in the box name.
-        Dim strdata_A As String = txtA0.Text
-        Dim strdata_B As String = txtA1.Text
-        Dim strdata_C As String = txtA2.Text
-        Dim strdata_D As String = txtA3.Text
-        Dim strdata_E As String = txtA4.Text
-        Dim strdata_F As String = txtB0.Text
-        Dim strdata_G As String = txtB1.Text
-        Dim strdata_H As String = txtB2.Text
-        Dim strdata_I As String = txtB3.Text
-        Dim strdata_J As String = txtB4.Text
-        Dim strdata_K As String = txtC0.Text
-        Dim strdata_L As String = txtC1.Text
-        Dim strdata_M As String = txtC2.Text
-        Dim strdata_N As String = txtC3.Text
-        Dim strdata_O As String = txtC4.Text
-        Dim strdata_P As String = txtD0.Text
-        Dim strdata_Q As String = txtD1.Text
-        Dim strdata_R As String = txtD2.Text
-        Dim strdata_S As String = txtD3.Text
-        Dim strdata_T As String = txtD4.Text
-        Dim strdata_U As String = txtE0.Text
-        Dim strdata_V As String = txtE1.Text
-        Dim strdata_W As String = txtE2.Text
-        Dim strdata_X As String = txtE3.Text
-        Dim strdata_Y As String = txtE4.Text
-        Dim strdata_Z As String = txtF0.Text
-
-        Dim strdata_AA As String = txtF1.Text
-        Dim strdata_AB As String = txtF2.Text
-        Dim strdata_AC As String = txtF3.Text
-        Dim strdata_AD As String = txtF4.Text
-        Dim strdata_AE As String = txtG0.Text
-        Dim strdata_AF As String = txtG1.Text
-        Dim strdata_AG As String = txtG2.Text
-        Dim strdata_AH As String = txtG3.Text
-        Dim strdata_AI As String = txtG4.Text
-        Dim strdata_AJ As String = txtH0.Text
-        Dim strdata_AK As String = txtH1.Text
-        Dim strdata_AL As String = txtH2.Text
-        Dim strdata_AM As String = txtH3.Text
-        Dim strdata_AN As String = txtH4.Text
-        Dim strdata_AO As String = txtI0.Text
-
-        Dim strdata_AP As String = txtI1.Text
-        Dim strdata_AQ As String = txtI2.Text
-        Dim strdata_AR As String = txtI3.Text
-        Dim strdata_AS As String = txtI4.Text
-        Dim strdata_AT As String = txtJ0.Text
-        Dim strdata_AU As String = txtJ1.Text
-        Dim strdata_AV As String = txtJ2.Text
-        Dim strdata_AW As String = txtJ3.Text
-        Dim strdata_AX As String = txtJ4.Text
-
         IniFileName = PathName & "\data.ini"
         ' Section "datalist" holds the branch (M1), account (K1), the four PIN digits (A1 to A4)
         ' and the web password (P1).
-        Call IniFileHandler.WritePrivateProfileString("datalist", "M1", PwdEnc(mise01), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "M1", PwdEnc(txtMise01.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist", "K1", PwdEnc(kouza01), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "K1", PwdEnc(txtKouza01.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
         ' Keys A1 to A4 are also used in "datalist2" for grid cells. The two sections keep them
         ' apart, so these writes must keep the section name "datalist".
-        Call IniFileHandler.WritePrivateProfileString("datalist", "A1", PwdEnc(ansyou01), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A1", PwdEnc(txtAnsyou01.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist", "A2", PwdEnc(ansyou02), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A2", PwdEnc(txtAnsyou02.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist", "A3", PwdEnc(ansyou03), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A3", PwdEnc(txtAnsyou03.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist", "A4", PwdEnc(ansyou04), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "A4", PwdEnc(txtAnsyou04.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist", "P1", PwdEnc(PowerDirectPW), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist", "P1", PwdEnc(txtPowerDirectPW.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
         ' Section "datalist2" holds the grid. Each key is its box name without the "txt" prefix,
         ' for example txtC3 is stored as C3, and the value read back for a key must go to the same
         ' box.
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "A0", PwdEnc(strdata_A), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A0", PwdEnc(txtA0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "A1", PwdEnc(strdata_B), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A1", PwdEnc(txtA1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "A2", PwdEnc(strdata_C), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A2", PwdEnc(txtA2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "A3", PwdEnc(strdata_D), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A3", PwdEnc(txtA3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "A4", PwdEnc(strdata_E), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "A4", PwdEnc(txtA4.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "B0", PwdEnc(strdata_F), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B0", PwdEnc(txtB0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "B1", PwdEnc(strdata_G), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B1", PwdEnc(txtB1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "B2", PwdEnc(strdata_H), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B2", PwdEnc(txtB2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "B3", PwdEnc(strdata_I), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B3", PwdEnc(txtB3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "B4", PwdEnc(strdata_J), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "B4", PwdEnc(txtB4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "C0", PwdEnc(strdata_K), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C0", PwdEnc(txtC0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "C1", PwdEnc(strdata_L), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C1", PwdEnc(txtC1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "C2", PwdEnc(strdata_M), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C2", PwdEnc(txtC2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "C3", PwdEnc(strdata_N), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C3", PwdEnc(txtC3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "C4", PwdEnc(strdata_O), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "C4", PwdEnc(txtC4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "D0", PwdEnc(strdata_P), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D0", PwdEnc(txtD0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "D1", PwdEnc(strdata_Q), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D1", PwdEnc(txtD1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "D2", PwdEnc(strdata_R), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D2", PwdEnc(txtD2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "D3", PwdEnc(strdata_S), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D3", PwdEnc(txtD3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "D4", PwdEnc(strdata_T), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "D4", PwdEnc(txtD4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "E0", PwdEnc(strdata_U), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E0", PwdEnc(txtE0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "E1", PwdEnc(strdata_V), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E1", PwdEnc(txtE1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "E2", PwdEnc(strdata_W), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E2", PwdEnc(txtE2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "E3", PwdEnc(strdata_X), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E3", PwdEnc(txtE3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "E4", PwdEnc(strdata_Y), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "E4", PwdEnc(txtE4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "F0", PwdEnc(strdata_Z), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F0", PwdEnc(txtF0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        ' strdata_AA continues the sequence after strdata_Z, so this is txtF1 and key F1.
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "F1", PwdEnc(strdata_AA), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F1", PwdEnc(txtF1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "F2", PwdEnc(strdata_AB), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F2", PwdEnc(txtF2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "F3", PwdEnc(strdata_AC), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F3", PwdEnc(txtF3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "F4", PwdEnc(strdata_AD), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "F4", PwdEnc(txtF4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "G0", PwdEnc(strdata_AE), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G0", PwdEnc(txtG0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "G1", PwdEnc(strdata_AF), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G1", PwdEnc(txtG1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "G2", PwdEnc(strdata_AG), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G2", PwdEnc(txtG2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "G3", PwdEnc(strdata_AH), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G3", PwdEnc(txtG3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "G4", PwdEnc(strdata_AI), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "G4", PwdEnc(txtG4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "H0", PwdEnc(strdata_AJ), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H0", PwdEnc(txtH0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "H1", PwdEnc(strdata_AK), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H1", PwdEnc(txtH1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "H2", PwdEnc(strdata_AL), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H2", PwdEnc(txtH2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "H3", PwdEnc(strdata_AM), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H3", PwdEnc(txtH3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "H4", PwdEnc(strdata_AN), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "H4", PwdEnc(txtH4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "I0", PwdEnc(strdata_AO), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I0", PwdEnc(txtI0.Text), IniFileName)
 
         IniFileName = PathName & "\data.ini"
-        ' strdata_AP is txtI1, continuing after I0 in the same row-then-column pattern.
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "I1", PwdEnc(strdata_AP), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I1", PwdEnc(txtI1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "I2", PwdEnc(strdata_AQ), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I2", PwdEnc(txtI2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "I3", PwdEnc(strdata_AR), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I3", PwdEnc(txtI3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "I4", PwdEnc(strdata_AS), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "I4", PwdEnc(txtI4.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "J0", PwdEnc(strdata_AT), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J0", PwdEnc(txtJ0.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "J1", PwdEnc(strdata_AU), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J1", PwdEnc(txtJ1.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "J2", PwdEnc(strdata_AV), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J2", PwdEnc(txtJ2.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "J3", PwdEnc(strdata_AW), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J3", PwdEnc(txtJ3.Text), IniFileName)
         IniFileName = PathName & "\data.ini"
-        Call IniFileHandler.WritePrivateProfileString("datalist2", "J4", PwdEnc(strdata_AX), IniFileName)
+        Call IniFileHandler.WritePrivateProfileString("datalist2", "J4", PwdEnc(txtJ4.Text), IniFileName)
 
         ' Light grey marks that the saved file now matches the boxes. The next edit after this
         ' turns the form pink again.
@@ -340,13 +273,9 @@ Partial Public Class Form1
             txtMise01.Text = Nothing
 
         End If
-        Dim PHS1 As Integer = txtMise01.Text.Length
-        Dim strPhsF As String
-        strPhsF = PHS1.ToString
-        ' strPhsF is a String compared with the number 3, so VB converts it to a number before
-        ' comparing. Focus moves on to txtKouza01 only when the length is exactly 3. Typing a
-        ' fourth character, or deleting back to 2, leaves focus where it is.
-        If strPhsF = 3 Then
+        ' Focus moves on to txtKouza01 only when the length is exactly 3. Typing a fourth
+        ' character, or deleting back to 2, leaves focus where it is.
+        If txtMise01.Text.Length = 3 Then
 
             txtKouza01.Select()
         Else
@@ -398,12 +327,8 @@ Partial Public Class Form1
             txtKouza01.Text = Nothing
 
         End If
-        Dim PHS1 As Integer = txtKouza01.Text.Length
-        Dim strPhsF As String
-        strPhsF = PHS1.ToString
-        ' Same string-to-number comparison as in txtMise01. Focus jumps to the first PIN box only
-        ' when the account box holds exactly 7 characters.
-        If strPhsF = 7 Then
+        ' Focus jumps to the first PIN box only when the account box holds exactly 7 characters.
+        If txtKouza01.Text.Length = 7 Then
             txtAnsyou01.Select()
         Else
 
