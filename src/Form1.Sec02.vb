@@ -24,14 +24,11 @@ Partial Public Class Form1
         ' further typing goes at the end instead of in front.
         txtSec02.SelectionStart = 2
 
-        '----seat check---
         Dim intLen As Integer
         Dim pstrCur As String = Nothing
 
-        '----check for length of string
-        Dim price As Integer = txtSec02.Text.Length
         ' intLen is the character count of the current code, after the case fixes above.
-        intLen = price.ToString
+        intLen = txtSec02.Text.Length
         pstrCur = txtSec02.Text
 
         ' Any length other than 2 counts as a broken code: an empty box, one character, or three

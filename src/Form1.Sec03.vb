@@ -28,12 +28,9 @@ Partial Public Class Form1
         txtSec03.SelectionStart = 2
 
         Dim seca As String
-        seca = Nothing
-        Dim z As Integer
-        z = txtSec03.Text.Length
-        Dim strLen As Integer
-        ' strLen is the current length of txtSec03.Text after the case change above.
-        strLen = CInt(z.ToString)
+        Dim intLen As Integer
+        ' intLen is the current length of txtSec03.Text after the case change above.
+        intLen = txtSec03.Text.Length
 
         ' seca is read after the text has been normalised, so it matches the Case labels below.
         seca = txtSec03.Text
@@ -41,7 +38,7 @@ Partial Public Class Form1
         ' Any length other than two counts as "no code": empty, one character, or three or more.
         ' That, or a full code other than the remembered one, resets the cell recorded in
         ' strMemSec03 to white, so just one highlight is reset, not the whole grid.
-        If Not (strLen = 2) Or strMemSec03 <> seca Then
+        If Not (intLen = 2) Or strMemSec03 <> seca Then
             ' The label is cleared after the Select, so it shows no value for a reset cell. Each
             ' branch clears strMemSec03 so a later edit does not reset the same cell again.
             Select Case strMemSec03
@@ -258,7 +255,7 @@ Partial Public Class Form1
         ' Exactly two characters means a full code. It is stored before the lookup, even when it
         ' names no cell, so the next edit that changes it knows which cell to reset. Replacing B3
         ' with B4 in one step, for example by typing over a selection, clears B3's pink above.
-        If strLen = 2 Then
+        If intLen = 2 Then
             strMemSec03 = txtSec03.Text
             Select Case seca
                 ' The label copies the cell's text at this moment. Later edits to that cell do not

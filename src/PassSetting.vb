@@ -86,18 +86,15 @@ Public Class PassSetting
     End Sub
     '暗号化
     Private Function PwdEnc(ByVal Str As String) As String
-        Dim RetStr As String = ""
         Dim WStr As String = ""
         While Str.Length > 0
             WStr = WStr & Format(Asc(Str.Substring(0, 1)), "000")
             Str = Str.Substring(1)
         End While
-        RetStr = WStr
-        Return RetStr
+        Return WStr
     End Function
     '複合化
     Private Function PwdDec(ByVal Str As String) As String
-        Dim RetStr As String = ""
         Dim WStr As String = ""
         Dim WChr As String
         While Str.Length > 0
@@ -105,13 +102,11 @@ Public Class PassSetting
             WStr = WStr & Chr(CInt(WChr))
             Str = Str.Substring(3)
         End While
-        RetStr = WStr
-        Return RetStr
+        Return WStr
     End Function
 
     Private Sub txtNowPW_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNowPW.KeyPress
         Dim Str As String = Space(255)
-        Dim LogonPWBuff As String = Nothing
 
         IniFileName = PathName & "\data.ini"
 
@@ -119,8 +114,7 @@ Public Class PassSetting
         IniGet = IniFileHandler.GetPrivateProfileString("datalist", "N1", "", Str, Len(Str), IniFileName)
         IniGetString = Strings.Left(Str, InStr(Str, vbNullChar) - 1)
 
-        LogonPWBuff = IniGetString
-        Select Case LogonPWBuff
+        Select Case IniGetString
             Case ""
 
 

@@ -42,38 +42,30 @@ Public Class SerialSet
 
     'パスワードの暗号化
     Private Function PwdEnc(ByVal Str As String) As String
-        Dim Enc_Str As String = ""
         Dim tmp As String = ""
-        Dim strLen As Integer
         Dim Result_Str As String
 
-        Enc_Str = ""
         Result_Str = ""
         Do Until Str.Length <= 0
             tmp = Format(Asc(Str.Substring(0, 1)), "000")
             Result_Str = Result_Str & tmp
             Str = Str.Substring(1)
         Loop
-        Enc_Str = Result_Str
-        Return Enc_Str
+        Return Result_Str
     End Function
 
     'パスワードの復号化
     Private Function PwdDec(ByVal Str As String) As String
-        Dim Dec_Str As String = ""
         Dim tmp As String = ""
         Dim Result_Str As String
-        Dim strLen As Integer
 
-        Dec_Str = ""
         Result_Str = ""
         Do Until Str.Length <= 0
             tmp = Str.Substring(0, 3)
             Result_Str = Result_Str & Chr(CInt(tmp))
             Str = Str.Substring(3)
         Loop
-        Dec_Str = Result_Str
-        Return Dec_Str
+        Return Result_Str
     End Function
 
     Private Sub SerialSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
