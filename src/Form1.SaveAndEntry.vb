@@ -248,7 +248,7 @@ Partial Public Class Form1
         ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
             ' Handle digits 0 through 9.
             Return
-        ElseIf AscW(strKeyPress) = 8 Then
+        ElseIf strKeyPress = vbBack Then
             ' Handle backspaces.
             Return
         Else
@@ -302,7 +302,7 @@ Partial Public Class Form1
         ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
             ' Handle digits 0 through 9.
             Return
-        ElseIf AscW(strKeyPress) = 8 Then
+        ElseIf strKeyPress = vbBack Then
             ' Handle backspaces.
             Return
         Else
@@ -355,7 +355,7 @@ Partial Public Class Form1
         ElseIf strKeyPress >= "0"c AndAlso strKeyPress <= "9"c Then
             ' Handle digits 0 through 9.
             Return
-        ElseIf AscW(strKeyPress) = 8 Then
+        ElseIf strKeyPress = vbBack Then
             ' Handle backspaces.
             Return
         Else
