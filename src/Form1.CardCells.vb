@@ -25,7 +25,7 @@ Partial Public Class Form1
     Friend WithEvents txtI3 As System.Windows.Forms.TextBox
     Friend WithEvents txtH3 As System.Windows.Forms.TextBox
 
-#Region " 住所検索 "
+#Region " カード入力 "
 
     ''' <summary>
     ''' Every handler below follows the same pattern: mark unsaved, upper-case, then move on. Focus

@@ -10,7 +10,7 @@ Partial Public Class Form1
         ' Shared read buffer, reused for every key below. It is filled once with 255 spaces, so
         ' Len(AA1) stays 255 on every call.
         Dim AA1 As String
-        ' One decoded security-card cell each. The name is row letter, T, column digit, and
+        ' One decoded security-card cell each. The name is column letter, T, row digit, and
         ' matches key An..Jn and text box txtAn..txtJn.
         Dim AT0 As String
         Dim AT1 As String
@@ -77,11 +77,11 @@ Partial Public Class Form1
         ' would return 0, Left would get length -1 and raise an ArgumentException.
         IniGetString = Strings.Left(AA1, (InStr(AA1, vbNullChar) - 1))
         ' N1 is decoded like every other field; only its emptiness is tested below.
-        Dim AA1_enc As String = PwdDec(IniGetString)
+        Dim N1_data As String = PwdDec(IniGetString)
 
         ' Only an empty decoded N1 counts as "no master password". In that case the reveal button
         ' is grayed and disabled, and the two masking lines below are skipped.
-        If AA1_enc = "" Then
+        If N1_data = "" Then
             btnPwdView.ForeColor = System.Drawing.Color.Gray
             btnPwdView.Enabled = False
         Else  ' パスワードの入力
@@ -157,7 +157,7 @@ Partial Public Class Form1
         IniGetString = ""
 
         IniFileName = PathName & "\data.ini"
-        ' Section "datalist2" holds the card grid: rows A to J and columns 0 to 4, giving 10 × 5 =
+        ' Section "datalist2" holds the card grid: columns A to J and rows 0 to 4, giving 10 × 5 =
         ' 50 keys. Key "C3", for example, fills txtC3 through CT3.
         IniGet = IniFileHandler.GetPrivateProfileString("datalist2", "A0", "", AA1, Len(AA1), IniFileName)
         IniGetString = Strings.Left(AA1, (InStr(AA1, vbNullChar) - 1))

@@ -367,7 +367,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Grid cell handler. Every txt[A-J][0-4] box follows the same pattern: mark the form edited,
-    ''' upper-case the text, then move focus to the same column one row down.
+    ''' upper-case the text, then move focus to the next box along the row.
     ''' </summary>
     Private Sub txtA0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA0.TextChanged
         If blnFormFirstTime = False Then
@@ -378,7 +378,7 @@ Partial Public Class Form1
         ' pass finds the text already upper case, assigns the same value and stops. There is no
         ' character filter here, so anything typed is kept and upper-cased.
         txtA0.Text = UCase(txtA0.Text)
-        ' Grid entry runs down a column, A0 to B0 to C0 and so on, not across a row. The box names
+        ' Grid entry runs across a row, A0 to B0 to C0 and so on, not down a column. The box names
         ' decide the order, and focus moves after any change, including clearing the box.
         txtB0.Select()
     End Sub
@@ -389,7 +389,7 @@ Partial Public Class Form1
         Else
         End If
         txtA1.Text = UCase(txtA1.Text)
-        ' Column 1 runs A1 to B1 and so on, in the same top-to-bottom order as column 0.
+        ' Row 1 runs A1 to B1 and so on, in the same left-to-right order as row 0.
         txtB1.Select()
     End Sub
 
@@ -399,7 +399,7 @@ Partial Public Class Form1
         Else
         End If
         txtA2.Text = UCase(txtA2.Text)
-        ' Column 2 runs top to bottom.
+        ' Row 2 runs left to right.
         txtB2.Select()
     End Sub
 
@@ -409,7 +409,7 @@ Partial Public Class Form1
         Else
         End If
         txtA3.Text = UCase(txtA3.Text)
-        ' Column 3 runs top to bottom.
+        ' Row 3 runs left to right.
         txtB3.Select()
     End Sub
 
@@ -419,7 +419,7 @@ Partial Public Class Form1
         Else
         End If
         txtA4.Text = UCase(txtA4.Text)
-        ' Column 4 runs top to bottom.
+        ' Row 4 runs left to right.
         txtB4.Select()
     End Sub
 
@@ -429,7 +429,7 @@ Partial Public Class Form1
         Else
         End If
         txtB0.Text = UCase(txtB0.Text)
-        ' Next box in column 0.
+        ' Next box in row 0.
         txtC0.Select()
     End Sub
 
@@ -475,7 +475,7 @@ Partial Public Class Form1
         Else
         End If
         txtC0.Text = UCase(txtC0.Text)
-        ' Column 0 continues to row D.
+        ' Row 0 continues to column D.
         txtD0.Select()
     End Sub
 
@@ -521,7 +521,7 @@ Partial Public Class Form1
         Else
         End If
         txtD0.Text = UCase(txtD0.Text)
-        ' Column 0 continues to row E.
+        ' Row 0 continues to column E.
         txtE0.Select()
     End Sub
 
@@ -567,7 +567,7 @@ Partial Public Class Form1
         Else
         End If
         txtE0.Text = UCase(txtE0.Text)
-        ' Column 0 continues to row F.
+        ' Row 0 continues to column F.
         txtF0.Select()
     End Sub
 
@@ -613,7 +613,7 @@ Partial Public Class Form1
         Else
         End If
         txtF0.Text = UCase(txtF0.Text)
-        ' Column 0 continues to row G.
+        ' Row 0 continues to column G.
         txtG0.Select()
     End Sub
 
@@ -659,7 +659,7 @@ Partial Public Class Form1
         Else
         End If
         txtG0.Text = UCase(txtG0.Text)
-        ' Column 0 continues to row H.
+        ' Row 0 continues to column H.
         txtH0.Select()
     End Sub
 
@@ -705,7 +705,7 @@ Partial Public Class Form1
         Else
         End If
         txtH0.Text = UCase(txtH0.Text)
-        ' Column 0 continues to row I.
+        ' Row 0 continues to column I.
         txtI0.Select()
     End Sub
 End Class
