@@ -1,7 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    '---kok seat01----
     ''' <summary>
     ''' First card code box: does for txtSec01 what txtSec02_TextChanged and txtSec03_TextChanged
     ''' do for theirs, with LightBlue as this box's colour. The cell is found by its name

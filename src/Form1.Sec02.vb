@@ -1,14 +1,13 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    '---kok seat02----
     Private Sub txtSec02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSec02.TextChanged
 
-        ' Handler for the second seat code box. It highlights the seat box whose name matches a
+        ' Handler for the second card code box. It highlights the cell box whose name matches a
         ' full two-character code, and clears the last one once the code no longer matches it.
-        ' Rows run A to J and seats 0 to 4, giving 10 × 5 = 50 codes from A0 to J4.
+        ' Columns run A to J and rows 0 to 4, giving 10 × 5 = 50 codes from A0 to J4.
         If txtSec02.Text = "l" Then
-            ' Rows run A to J, so L is not a row letter. A lone l or L becomes I. Assigning Text
+            ' Columns run A to J, so L is not a column letter. A lone l or L becomes I. Assigning Text
             ' here raises TextChanged again, so this handler first runs nested with "I" and then
             ' continues here with the new text.
             txtSec02.Text = "I"
@@ -33,10 +32,10 @@ Partial Public Class Form1
 
         ' Any length other than 2 counts as a broken code: an empty box, one character, or three
         ' or more characters. All of these, and a full code other than the remembered one, release
-        ' the seat remembered from the last full code.
+        ' the cell remembered from the last full code.
         If intLen <> 2 Or strMemSec02 <> pstrCur Then
 
-            ' strMemSec02 holds the code of the seat currently shown in gold. Each case turns that
+            ' strMemSec02 holds the code of the cell currently shown in gold. Each case turns that
             ' box back to white and empties the memory. The next short-length edit then matches
             ' Case Else and does nothing further.
             Select Case strMemSec02
@@ -291,24 +290,24 @@ Partial Public Class Form1
                     lblSecSet02.Text = txtJ4.Text
                     txtJ4.BackColor = Color.White
                     strMemSec02 = ""
-                ' Reached when nothing is remembered or the stored code is not a seat.
+                ' Reached when nothing is remembered or the stored code is not a cell.
                 Case Else
 
             End Select
-            ' The label is blanked after the release, so it shows no value for a released seat.
+            ' The label is blanked after the release, so it shows no value for a released cell.
             lblSecSet02.Text = ""
 
         End If
 
-        ' Only an exact two-character code selects a seat. For example, "B" does nothing here,
+        ' Only an exact two-character code selects a cell. For example, "B" does nothing here,
         ' while "B3" gold-highlights txtB3.
         If intLen = 2 Then
-            ' The code is remembered before the lookup and even when it names no seat. The next
+            ' The code is remembered before the lookup and even when it names no cell. The next
             ' edit that changes it will then look it up in the reset block above.
             strMemSec02 = txtSec02.Text
 
             ' pstrCur holds the same text as txtSec02.Text, captured after the case fixes above.
-            ' Each case copies the seat box's text into the label beside the code and marks the
+            ' Each case copies the cell box's text into the label beside the code and marks the
             ' box Gold.
             Select Case pstrCur
                 Case "A0"
@@ -516,7 +515,7 @@ Partial Public Class Form1
 
             End Select
 
-            ' Focus moves to the next seat entry after any two-character code, matched or not.
+            ' Focus moves to the next card code box after any two-character code, matched or not.
             ' Typing a third character here is therefore only possible by returning to this box.
             txtSec03.Select()
 
