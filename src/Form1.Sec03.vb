@@ -1,4 +1,3 @@
-Imports System
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Runtime.InteropServices
-
 Public Class PassSetting
 
     Private IniFileName As String
