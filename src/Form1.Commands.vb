@@ -154,7 +154,7 @@ Partial Public Class Form1
 
 #End Region
 
-    '-----------------------------------------------------ANS03.01入力の黒窓----------------------------------------------------------
+    '----------------------------------------ログインパスワード入力----------------------------------------
     Private Sub txtPowerDirectPW_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPowerDirectPW.TextChanged
         If blnFormFirstTime = False Then
             Me.BackColor = Color.Pink
